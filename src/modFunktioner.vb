@@ -1,10 +1,11 @@
 Imports System.Runtime.InteropServices
 Imports System.IO
 Imports System.Security.Principal
+Imports System.Security.Cryptography
 
 Module modFunktioner
 
-    Private Declare Sub SHChangeNotify Lib "shell32.dll" (ByVal wEventId As Integer, ByVal uFlags As Integer, ByRef dwItem1 As Object, ByRef dwItem2 As Object)
+    Private Declare Sub SHChangeNotify Lib "shell32.dll" (ByVal wEventId As Integer, ByVal uFlags As Integer, ByVal dwItem1 As IntPtr, ByVal dwItem2 As IntPtr)
     Private Const HKEY_CLASSES_ROOT As Integer = &H80000000
     Private Const SHCNE_ASSOCCHANGED As Integer = &H8000000
     Private Const SHCNF_IDLIST As Integer = &H0
@@ -165,7 +166,60 @@ Module modFunktioner
 
         ' Tells Explorer the associations changed so icons and open actions apply without a
         ' restart.
-        SHChangeNotify(SHCNE_ASSOCCHANGED, SHCNF_IDLIST, 0, 0)
+        SHChangeNotify(SHCNE_ASSOCCHANGED, SHCNF_IDLIST, IntPtr.Zero, IntPtr.Zero)
     End Sub
+
+    ''' <summary>
+    ''' Encrypts Tekst with AES under a key derived from Kode over a random salt. The result is
+    ''' Base64 of the HMAC, the salt, the IV and the cipher text, so WriteAllText and ReadAllText
+    ''' keep it intact.
+    ''' </summary>
+    Public Function Encrypt(ByVal Tekst As String, ByVal Kode As String) As String
+        Dim Salt(15) As Byte
+        Using Rng = RandomNumberGenerator.Create()
+            Rng.GetBytes(Salt)
+        End Using
+        Dim Nøgle As Byte() = AfledNøgle(Kode, Salt)
+        Using Algoritme = Aes.Create()
+            Algoritme.Key = Nøgle.Take(32).ToArray()
+            Dim Data As Byte() = System.Text.Encoding.UTF8.GetBytes(Tekst)
+            Dim Chiffer As Byte() = Salt.Concat(Algoritme.IV).Concat(Algoritme.CreateEncryptor().TransformFinalBlock(Data, 0, Data.Length)).ToArray()
+            Using Mac As New HMACSHA256(Nøgle.Skip(32).ToArray())
+                Return Convert.ToBase64String(Mac.ComputeHash(Chiffer).Concat(Chiffer).ToArray())
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Reverses Encrypt. A wrong Kode, or text that Encrypt did not write, gives "+ERR": the HMAC
+    ''' is checked before anything is decrypted.
+    ''' </summary>
+    Public Function Decrypt(ByVal Tekst As String, ByVal Kode As String) As String
+        Try
+            Dim Data As Byte() = Convert.FromBase64String(Tekst)
+            Dim Chiffer As Byte() = Data.Skip(32).ToArray()
+            If Chiffer.Length < 48 Then Return "+ERR"
+            Dim Nøgle As Byte() = AfledNøgle(Kode, Chiffer.Take(16).ToArray())
+            Using Mac As New HMACSHA256(Nøgle.Skip(32).ToArray())
+                If Not Mac.ComputeHash(Chiffer).SequenceEqual(Data.Take(32)) Then Return "+ERR"
+            End Using
+            Using Algoritme = Aes.Create()
+                Algoritme.Key = Nøgle.Take(32).ToArray()
+                Algoritme.IV = Chiffer.Skip(16).Take(16).ToArray()
+                Return System.Text.Encoding.UTF8.GetString(Algoritme.CreateDecryptor().TransformFinalBlock(Chiffer, 32, Chiffer.Length - 32))
+            End Using
+        Catch
+            Return "+ERR"
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' 32 bytes of AES key followed by 32 bytes of HMAC key.
+    ''' </summary>
+    Private Function AfledNøgle(ByVal Kode As String, ByVal Salt As Byte()) As Byte()
+        Using Afledning As New Rfc2898DeriveBytes(Kode, Salt, 10000)
+            Return Afledning.GetBytes(64)
+        End Using
+    End Function
 
 End Module
