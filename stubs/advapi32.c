@@ -41,17 +41,15 @@ static int store(const char *key, const char *value) {
     FILE *f = fopen(registry_file(), "r");
     char *out = calloc(1, 1), line[MAX_LINE];
     size_t len = 0, klen = strlen(key);
-    int found = 0;
     while (f && fgets(line, sizeof line, f)) {
         int same = line[0] != '#' && strncmp(line, key, klen) == 0 && line[klen] == '\t';
-        if (same) { found = 1; if (value == NULL) same = 0; }
-        if (same) continue;
+        if (same && value == NULL) { fclose(f); free(out); return ERROR_SUCCESS; } /* already there */
+        if (same) continue; /* written again below, with the new value */
         out = realloc(out, len + strlen(line) + 1);
         strcpy(out + len, line);
         len += strlen(line);
     }
     if (f) fclose(f);
-    if (found && value == NULL) { free(out); return ERROR_SUCCESS; }
     f = fopen(registry_file(), "w");
     if (!f) { free(out); return 5; /* ERROR_ACCESS_DENIED */ }
     fprintf(f, "%s%s\t%s\n", out, key, value ? value : "");
