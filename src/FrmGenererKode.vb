@@ -90,7 +90,7 @@ Public Class FrmGenererKode
 
     Private Sub CmdKopierBrugernavn_Click(sender As Object, e As EventArgs) Handles cmdKopierBrugernavn.Click
         Clipboard.Clear()
-        Clipboard.SetText(txtKode.Text)
+        If txtKode.Text <> String.Empty Then Clipboard.SetText(txtKode.Text)
         FrmNy.txtAdgangskode.Text = txtKode.Text
     End Sub
 End Class

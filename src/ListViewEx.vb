@@ -47,7 +47,9 @@ Public Class ListViewEx
                 If htInfo.Location = ListViewHitTestLocations.Label _
                 AndAlso htInfo.Item.Index <> intLast Then
                     Try
-                        Me.Items(intLast).BackColor = Me.BackColor
+                        If intLast < Me.Items.Count Then
+                            Me.Items(intLast).BackColor = Me.BackColor
+                        End If
                         htInfo.Item.BackColor = hColor
                         intLast = htInfo.Item.Index
                     Catch ex As Exception

@@ -26,6 +26,7 @@ Public Class ZenratroData
     ''' </summary>
     Sub New()
         Items = New ObservableCollection(Of ZenratroData)()
+        AddHandler Items.CollectionChanged, AddressOf NotifyCollectionChanged
     End Sub
 
     Private _items As ObservableCollection(Of ZenratroData)
@@ -47,7 +48,7 @@ Public Class ZenratroData
             ' Equals is an ordinal, case-sensitive comparison. Changing "abc" to "ABC" raises an
             ' event, but assigning "abc" again does not. The other text setters follow the same
             ' rule.
-            If Not value.Equals(_Titel) Then
+            If Not String.Equals(value, _Titel) Then
                 _Titel = value
                 NotifyPropertyChanged("Titel")
             End If
@@ -60,7 +61,7 @@ Public Class ZenratroData
             Return _Brugernavn
         End Get
         Set(value As String)
-            If Not value.Equals(_Brugernavn) Then
+            If Not String.Equals(value, _Brugernavn) Then
                 _Brugernavn = value
                 NotifyPropertyChanged("Brugernavn")
             End If
@@ -73,7 +74,7 @@ Public Class ZenratroData
             Return _Adgangskode
         End Get
         Set(value As String)
-            If Not value.Equals(_Adgangskode) Then
+            If Not String.Equals(value, _Adgangskode) Then
                 _Adgangskode = value
                 NotifyPropertyChanged("Adgangskode")
             End If
@@ -86,7 +87,7 @@ Public Class ZenratroData
             Return _Hjemmeside
         End Get
         Set(value As String)
-            If Not value.Equals(_Hjemmeside) Then
+            If Not String.Equals(value, _Hjemmeside) Then
                 _Hjemmeside = value
                 NotifyPropertyChanged("Hjemmeside")
             End If
@@ -99,7 +100,7 @@ Public Class ZenratroData
             Return _Noter
         End Get
         Set(value As String)
-            If Not value.Equals(_Noter) Then
+            If Not String.Equals(value, _Noter) Then
                 _Noter = value
                 NotifyPropertyChanged("Noter")
             End If

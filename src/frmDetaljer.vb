@@ -57,17 +57,17 @@ Public Class frmDetaljer
 
     Private Sub CmdKopierBrugernavn_Click(sender As Object, e As EventArgs) Handles cmdKopierBrugernavn.Click
         Clipboard.Clear()
-        Clipboard.SetText(txtBrugernavn.Text)
+        If txtBrugernavn.Text <> String.Empty Then Clipboard.SetText(txtBrugernavn.Text)
     End Sub
 
     Private Sub CmdKopierAdgangskode_Click(sender As Object, e As EventArgs) Handles cmdKopierAdgangskode.Click
         Clipboard.Clear()
-        Clipboard.SetText(txtAdgangskode.Text)
+        If txtAdgangskode.Text <> String.Empty Then Clipboard.SetText(txtAdgangskode.Text)
     End Sub
 
     Private Sub CmdKopierHjemmeside_Click(sender As Object, e As EventArgs) Handles cmdKopierHjemmeside.Click
         Clipboard.Clear()
-        Clipboard.SetText(txtHjemmeside.Text)
+        If txtHjemmeside.Text <> String.Empty Then Clipboard.SetText(txtHjemmeside.Text)
     End Sub
 
 End Class

@@ -14,6 +14,7 @@ Module modFunktioner
 
     Private Declare Function RegCreateKey Lib "advapi32.dll" Alias "RegCreateKeyA" (ByVal hKey As Integer, ByVal lpSubKey As String, ByRef phkResult As Integer) As Integer
     Private Declare Function RegSetValue Lib "advapi32.dll" Alias "RegSetValueA" (ByVal hKey As Integer, ByVal lpSubKey As String, ByVal dwType As Integer, ByVal lpData As String, ByVal cbData As Integer) As Integer
+    Private Declare Function RegCloseKey Lib "advapi32.dll" (ByVal hKey As Integer) As Integer
 
     ''' <summary>
     ''' Walks back to the last ':' or '\'. InStr matches either character alone, not the pair.
@@ -144,25 +145,29 @@ Module modFunktioner
         lpData = Programnavn
         RetVal = RegCreateKey(HKEY_CLASSES_ROOT, lpSubKey, phkResult)
         RetVal = RegSetValue(phkResult, "", REG_SZ, lpData, 0)
+        RetVal = RegCloseKey(phkResult)
 
         lpSubKey = FilEndelse
         lpData = Programnavn
         RetVal = RegCreateKey(HKEY_CLASSES_ROOT, lpSubKey, phkResult)
         RetVal = RegSetValue(phkResult, "", REG_SZ, lpData, 0)
+        RetVal = RegCloseKey(phkResult)
 
         '"Starter" programmet
         lpSubKey = Programnavn
-        lpData = ProgramSti & " %1"
+        lpData = """" & ProgramSti & """ ""%1"""
         RetVal = RegCreateKey(HKEY_CLASSES_ROOT, lpSubKey, phkResult)
         ' The subkey argument creates Programnavn\shell\open\command and sets its default value.
         ' Explorer replaces %1 with the opened file's path.
         RetVal = RegSetValue(phkResult, "shell\open\command", REG_SZ, lpData, MAX_PATH)
+        RetVal = RegCloseKey(phkResult)
 
         '"Starter" ikonet
         lpSubKey = Programnavn
         lpData = IkonFil
         RetVal = RegCreateKey(HKEY_CLASSES_ROOT, lpSubKey, phkResult)
         RetVal = RegSetValue(phkResult, "DefaultIcon", REG_SZ, lpData, MAX_PATH)
+        RetVal = RegCloseKey(phkResult)
 
         ' Tells Explorer the associations changed so icons and open actions apply without a
         ' restart.

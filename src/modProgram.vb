@@ -11,12 +11,15 @@ Module modProgram
                 ' Decrypt returns "+ERR" when the key does not fit.
                 If Dekrypteret IsNot String.Empty Then
                     If Dekrypteret = "+ERR" Then ''Fejl i dekryptering
-                        ' XML_Gem later encrypts with whatever txtKode holds, so a key typed here
-                        ' also becomes the save key.
+                        ' The key typed here opens only the imported file. XML_Gem encrypts with
+                        ' txtKode after a login that returned OK, so both are put back afterwards.
+                        Dim Kode As String = frmLogInd.txtKode.Text
                         If frmLogInd.ShowDialog(frmMain) = DialogResult.OK Then ''Prøv en gang til
                             ImporterData(LV, Filnavn)
-                            Exit Sub
                         End If
+                        frmLogInd.txtKode.Text = Kode
+                        frmLogInd.DialogResult = DialogResult.OK
+                        Exit Sub
                     Else
                         ' XML parsing turns CRLF into LF, which is why Noter is converted back to
                         ' CRLF below. Every Dokument must have a Noter element, or .Value throws.

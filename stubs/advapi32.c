@@ -1,9 +1,10 @@
 /*
- * Stand-in for advapi32.dll's RegCreateKeyA and RegSetValueA, for running Kryptering under Mono
- * on Linux, where there is no Windows registry. Built as libadvapi32.so beside Kryptering.exe.
- * The keys live in one plain text file, one line a key: "HKEY_CLASSES_ROOT\sub\key<TAB>value".
- * The file is the one named by the environment variable STUB_REGISTRY, else registry.txt in the
- * current folder. Lines that begin with '#' are notes (see shell32.c) and are kept as they are.
+ * Stand-in for advapi32.dll's RegCreateKeyA, RegSetValueA and RegCloseKey, for running Kryptering
+ * under Mono on Linux, where there is no Windows registry. Built as libadvapi32.so beside
+ * Kryptering.exe. The keys live in one plain text file, one line a key:
+ * "HKEY_CLASSES_ROOT\sub\key<TAB>value". The file is the one named by the environment variable
+ * STUB_REGISTRY, else registry.txt in the current folder. Lines that begin with '#' are notes
+ * (see shell32.c) and are kept as they are.
  */
 #include <stdio.h>
 #include <stdlib.h>
@@ -16,7 +17,7 @@
 #define MAX_KEYS 256
 #define MAX_LINE 4096
 
-static char *keys[MAX_KEYS]; /* handle n is the key path keys[n - 1] */
+static char *keys[MAX_KEYS]; /* handle n is the key path keys[n - 1]; NULL once closed */
 static int nkeys;
 
 static const char *registry_file(void) {
@@ -60,12 +61,15 @@ static int store(const char *key, const char *value) {
 
 int32_t RegCreateKeyA(int32_t hKey, const char *lpSubKey, int32_t *phkResult) {
     const char *parent = key_path(hKey);
-    if (!parent || nkeys == MAX_KEYS) return ERROR_INVALID_HANDLE;
+    int n = 0;
+    while (n < nkeys && keys[n]) n++; /* the first closed handle, else a new one */
+    if (!parent || n == MAX_KEYS) return ERROR_INVALID_HANDLE;
     char *path = join(parent, lpSubKey);
     int rc = store(path, NULL);
     if (rc != ERROR_SUCCESS) { free(path); return rc; }
-    keys[nkeys++] = path;
-    *phkResult = nkeys;
+    keys[n] = path;
+    if (n == nkeys) nkeys++;
+    *phkResult = n + 1;
     return ERROR_SUCCESS;
 }
 
@@ -77,4 +81,11 @@ int32_t RegSetValueA(int32_t hKey, const char *lpSubKey, int32_t dwType, const c
     int rc = store(path, lpData ? lpData : "");
     free(path);
     return rc;
+}
+
+int32_t RegCloseKey(int32_t hKey) {
+    if (hKey < 1 || hKey > nkeys || !keys[hKey - 1]) return ERROR_INVALID_HANDLE;
+    free(keys[hKey - 1]);
+    keys[hKey - 1] = NULL;
+    return ERROR_SUCCESS;
 }

@@ -33,9 +33,15 @@ Public Class DatafilTest
     Public Sub StartBederOmKodenIgenVedForkertKode()
         Kør(Sub() Gem("rigtig", Dok("Bank"), Dok("Alfa")),
             Sub()
-                Besvar(DialogResult.OK, Sub(f) Forms.frmLogInd.txtKode.Text = "forkert")
+                Dim TomtSvar As DialogResult
+                Besvar(DialogResult.OK, Sub(f)
+                                            Forms.frmLogInd.cmdOk.PerformClick()
+                                            TomtSvar = f.DialogResult
+                                            Forms.frmLogInd.txtKode.Text = "forkert"
+                                        End Sub)
                 Besvar(DialogResult.OK, Sub(f) Forms.frmLogInd.txtKode.Text = "rigtig")
                 Start()
+                Assert.Equal(DialogResult.None, TomtSvar)
                 Assert.Equal({"Alfa", "Bank"}, Titler())
                 Assert.Equal("Antal dokumenter: 2", Forms.frmMain.sbText.Text)
             End Sub,
@@ -43,6 +49,16 @@ Public Class DatafilTest
                 Besvar(DialogResult.Cancel)
                 Forms.frmMain.Show()
                 Assert.False(Forms.frmMain.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DokumentUdenFelterÅbnesMedTommeFelter()
+        Kør(Sub()
+                File.WriteAllText(AppPath() & "\Data.ktf", Encrypt("<Dokumenter><Dokument><Titel>Bank</Titel><Noter /></Dokument><Dokument><Noter /></Dokument></Dokumenter>", "k"))
+                Besvar(DialogResult.OK, Sub(f) Forms.frmLogInd.txtKode.Text = "k")
+                Start()
+                Assert.Equal({"", "Bank"}, Titler())
             End Sub)
     End Sub
 
@@ -93,6 +109,31 @@ Public Class DatafilTest
                 Assert.Equal({"Alfa", "Bank"}, Titler())
                 Genåbn()
                 Assert.Equal({"Alfa", "Bank"}, Titler())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportMedEnAndenKodeGemmerMedBrugerensEgenKode()
+        Kør(Sub()
+                Gem("anden", Dok("Cafe"))
+                File.Move(AppPath() & "\Data.ktf", "andet.ktf")
+            End Sub,
+            Sub()
+                Gem("k", Dok("Alfa"))
+                Start()
+                Forms.frmMain.dlgOpen.FileName = Path.GetFullPath("andet.ktf")
+                Besvar(DialogResult.Yes)
+                Besvar(DialogResult.OK, Sub(f) f.AcceptButton.PerformClick())
+                Besvar(DialogResult.OK, Sub(f) Forms.frmLogInd.txtKode.Text = "anden")
+                Forms.frmMain.mnuImporterData.PerformClick()
+                Besvar(DialogResult.Yes)
+                Besvar(DialogResult.OK, Sub(f) f.AcceptButton.PerformClick())
+                Besvar(DialogResult.Cancel)
+                Forms.frmMain.mnuImporterData.PerformClick()
+                Assert.Contains("<Titel>Cafe</Titel>", Decrypt(File.ReadAllText(AppPath() & "\Data.ktf"), "k"))
+                Besvar(DialogResult.Yes)
+                Forms.frmMain.mnuRydAlleData.PerformClick()
+                Assert.Equal("<Dokumenter />", Decrypt(File.ReadAllText(AppPath() & "\Data.ktf"), "k"))
             End Sub)
     End Sub
 End Class

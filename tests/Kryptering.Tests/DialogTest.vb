@@ -66,7 +66,7 @@ Public Class DialogTest
                 Klik(Forms.frmIndstillinger.cmdFileType)
                 Dim Linjer As String() = File.ReadAllLines("registry.txt")
                 Assert.Contains("HKEY_CLASSES_ROOT\.ktf" & vbTab & "Krypteret dokument", Linjer)
-                Assert.Contains("HKEY_CLASSES_ROOT\Krypteret dokument\shell\open\command" & vbTab & AppPath() & "\Kryptering.exe %1", Linjer)
+                Assert.Contains("HKEY_CLASSES_ROOT\Krypteret dokument\shell\open\command" & vbTab & """" & AppPath() & "\Kryptering.exe"" ""%1""", Linjer)
                 Assert.Contains("HKEY_CLASSES_ROOT\Krypteret dokument\DefaultIcon" & vbTab, Linjer)
                 Assert.Single(Linjer, Function(l) l.StartsWith("HKEY_CLASSES_ROOT\Krypteret dokument\shell\open\command"))
                 Assert.Contains("# SHChangeNotify 0x08000000", Linjer)

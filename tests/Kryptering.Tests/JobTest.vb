@@ -23,7 +23,7 @@ Public Class JobTest
     <Fact>
     Public Sub DetaljerViserDokumentetOgKopiererFelterne()
         Kør(Sub()
-                Gem("k", Dok("Bank", "anna", Hjemmeside:="bank.dk"), Dok("Cafe"))
+                Gem("k", Dok("Bank", Hjemmeside:="bank.dk"), Dok("Cafe"))
                 Start()
                 Vælg("Bank")
                 Dim Titel As String = Nothing, Kopier As New List(Of String)
@@ -36,7 +36,7 @@ Public Class JobTest
                                             End Sub)
                 Forms.frmMain.mnuVisDetaljer.PerformClick()
                 Assert.Equal("Bank", Titel)
-                Assert.Equal({"anna", "kode-Bank", "bank.dk"}, Kopier)
+                Assert.Equal({"", "kode-Bank", "bank.dk"}, Kopier)
                 Assert.Equal("", Forms.frmDetaljer.txtAdgangskode.Text)
             End Sub)
     End Sub
@@ -114,6 +114,7 @@ Public Class JobTest
                                                 Assert.Matches("^[0-9]{12}$", Generer.txtKode.Text)
                                                 Generer.chkTal.Checked = False
                                                 Assert.Equal("", Generer.txtKode.Text)
+                                                Generer.cmdKopierBrugernavn.PerformClick()
                                                 Generer.chkSmå.Checked = True
                                                 Assert.Matches("^[a-km-z]{12}$", Generer.txtKode.Text)
                                                 Generer.cmdKopierBrugernavn.PerformClick()
@@ -180,6 +181,26 @@ Public Class JobTest
                 Assert.True(Forms.frmMain.lvMain.HighlightItemUnderMouse And Forms.frmIndstillinger.chkItemHighlight.Checked)
                 Klik(Forms.frmIndstillinger.chkItemHighlight)
                 Assert.False(Forms.frmMain.lvMain.HighlightItemUnderMouse)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FremhævningFølgerMusenOgsåEfterSlet()
+        Kør(Sub()
+                Gem("k", Dok("Alfa"), Dok("Bank"))
+                Start()
+                Klik(Forms.frmIndstillinger.chkItemHighlight)
+                Dim Liste As ListViewEx = Forms.frmMain.lvMain
+                Dim Mus = Sub(Række As Integer)
+                              Dim Felt = Liste.GetItemRect(Række, ItemBoundsPortion.Label)
+                              GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Liste, {New MouseEventArgs(MouseButtons.None, 0, Felt.X + 2, Felt.Y + 2, 0)})
+                          End Sub
+                Mus(1)
+                Vælg("Bank")
+                Besvar(DialogResult.Yes)
+                Forms.frmMain.mnuSlet.PerformClick()
+                Mus(0)
+                Assert.NotEqual(Liste.BackColor, Liste.Items(0).BackColor)
             End Sub)
     End Sub
 
