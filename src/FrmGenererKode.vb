@@ -89,8 +89,7 @@ Public Class FrmGenererKode
     End Sub
 
     Private Sub CmdKopierBrugernavn_Click(sender As Object, e As EventArgs) Handles cmdKopierBrugernavn.Click
-        Clipboard.Clear()
-        If txtKode.Text <> String.Empty Then Clipboard.SetText(txtKode.Text)
+        Kopier(txtKode.Text)
         FrmNy.txtAdgangskode.Text = txtKode.Text
     End Sub
 End Class

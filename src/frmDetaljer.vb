@@ -56,18 +56,15 @@ Public Class frmDetaljer
     End Sub
 
     Private Sub CmdKopierBrugernavn_Click(sender As Object, e As EventArgs) Handles cmdKopierBrugernavn.Click
-        Clipboard.Clear()
-        If txtBrugernavn.Text <> String.Empty Then Clipboard.SetText(txtBrugernavn.Text)
+        Kopier(txtBrugernavn.Text)
     End Sub
 
     Private Sub CmdKopierAdgangskode_Click(sender As Object, e As EventArgs) Handles cmdKopierAdgangskode.Click
-        Clipboard.Clear()
-        If txtAdgangskode.Text <> String.Empty Then Clipboard.SetText(txtAdgangskode.Text)
+        Kopier(txtAdgangskode.Text)
     End Sub
 
     Private Sub CmdKopierHjemmeside_Click(sender As Object, e As EventArgs) Handles cmdKopierHjemmeside.Click
-        Clipboard.Clear()
-        If txtHjemmeside.Text <> String.Empty Then Clipboard.SetText(txtHjemmeside.Text)
+        Kopier(txtHjemmeside.Text)
     End Sub
 
 End Class

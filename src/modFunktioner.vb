@@ -117,9 +117,9 @@ Module modFunktioner
         Process.Start(Url)
     End Sub
     Public Sub Kopier(ByVal strText As String)
-        ' Clipboard.SetText throws on an empty string, so strText must not be empty.
+        ' Clipboard.SetText throws on an empty string, so an empty strText only clears the clipboard.
         Clipboard.Clear()
-        Clipboard.SetText(strText)
+        If strText <> String.Empty Then Clipboard.SetText(strText)
     End Sub
     Public Function GetLongPathName(strPath As String) As String
         ' Relative paths are resolved against the current working directory.
