@@ -6,13 +6,14 @@ Public Class frmSøg
     End Sub
 
     ''' <summary>
-    ''' Lists the entries whose title, user name, website or notes hold the text, ignoring case.
+    ''' Lists the entries whose title, user name, website or notes hold the text, ignoring case. A
+    ''' field that the file left out is Nothing and holds no text.
     ''' </summary>
     Private Sub TxtSøg_TextChanged(sender As Object, e As EventArgs) Handles txtSøg.TextChanged
         lstResultat.Items.Clear()
         If txtSøg.Text = String.Empty Then Exit Sub
         For Each Dok As ZenratroData In DokumenterAccess
-            If {Dok.Titel, Dok.Brugernavn, Dok.Hjemmeside, Dok.Noter}.Any(Function(Felt) Felt.IndexOf(txtSøg.Text, StringComparison.OrdinalIgnoreCase) >= 0) Then
+            If {Dok.Titel, Dok.Brugernavn, Dok.Hjemmeside, Dok.Noter}.Any(Function(Felt) Felt IsNot Nothing AndAlso Felt.IndexOf(txtSøg.Text, StringComparison.OrdinalIgnoreCase) >= 0) Then
                 lstResultat.Items.Add(Dok)
             End If
         Next

@@ -59,6 +59,8 @@ Public Class DatafilTest
                 Besvar(DialogResult.OK, Sub(f) Forms.frmLogInd.txtKode.Text = "k")
                 Start()
                 Assert.Equal({"", "Bank"}, Titler())
+                Forms.frmSøg.txtSøg.Text = "bank"
+                Assert.Single(Forms.frmSøg.lstResultat.Items)
             End Sub)
     End Sub
 
