@@ -32,7 +32,7 @@ Partial Class FrmGenererKode
         Me.Label1 = New System.Windows.Forms.Label()
         Me.cmdGenerer = New System.Windows.Forms.Button()
         Me.cmdLuk = New System.Windows.Forms.Button()
-        Me.cmdKopierBrugernavn = New System.Windows.Forms.Button()
+        Me.cmdKopier = New System.Windows.Forms.Button()
         Me.lblLen = New System.Windows.Forms.Label()
         CType(Me.tbPass, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -128,16 +128,16 @@ Partial Class FrmGenererKode
         Me.cmdLuk.Text = "Luk"
         Me.cmdLuk.UseVisualStyleBackColor = True
         '
-        'cmdKopierBrugernavn
+        'cmdKopier
         '
-        Me.cmdKopierBrugernavn.Image = CType(resources.GetObject("cmdKopierBrugernavn.Image"), System.Drawing.Image)
-        Me.cmdKopierBrugernavn.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.cmdKopierBrugernavn.Location = New System.Drawing.Point(363, 11)
-        Me.cmdKopierBrugernavn.Name = "cmdKopierBrugernavn"
-        Me.cmdKopierBrugernavn.Size = New System.Drawing.Size(90, 25)
-        Me.cmdKopierBrugernavn.TabIndex = 13
-        Me.cmdKopierBrugernavn.Text = "Kopier"
-        Me.cmdKopierBrugernavn.UseVisualStyleBackColor = True
+        Me.cmdKopier.Image = CType(resources.GetObject("cmdKopier.Image"), System.Drawing.Image)
+        Me.cmdKopier.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdKopier.Location = New System.Drawing.Point(363, 11)
+        Me.cmdKopier.Name = "cmdKopier"
+        Me.cmdKopier.Size = New System.Drawing.Size(90, 25)
+        Me.cmdKopier.TabIndex = 13
+        Me.cmdKopier.Text = "Kopier"
+        Me.cmdKopier.UseVisualStyleBackColor = True
         '
         'lblLen
         '
@@ -156,7 +156,7 @@ Partial Class FrmGenererKode
         Me.CancelButton = Me.cmdLuk
         Me.ClientSize = New System.Drawing.Size(465, 224)
         Me.Controls.Add(Me.lblLen)
-        Me.Controls.Add(Me.cmdKopierBrugernavn)
+        Me.Controls.Add(Me.cmdKopier)
         Me.Controls.Add(Me.cmdLuk)
         Me.Controls.Add(Me.cmdGenerer)
         Me.Controls.Add(Me.Label1)
@@ -190,6 +190,6 @@ Partial Class FrmGenererKode
     Friend WithEvents Label1 As Label
     Friend WithEvents cmdGenerer As Button
     Friend WithEvents cmdLuk As Button
-    Friend WithEvents cmdKopierBrugernavn As Button
+    Friend WithEvents cmdKopier As Button
     Friend WithEvents lblLen As Label
 End Class

@@ -88,7 +88,7 @@ Public Class FrmGenererKode
         txtKode.Text = CreateRandomPassword(chkStore.Checked, chkTegn.Checked, chkSmå.Checked, chkTal.Checked, tbPass.Value)
     End Sub
 
-    Private Sub CmdKopierBrugernavn_Click(sender As Object, e As EventArgs) Handles cmdKopierBrugernavn.Click
+    Private Sub CmdKopier_Click(sender As Object, e As EventArgs) Handles cmdKopier.Click
         Kopier(txtKode.Text)
         FrmNy.txtAdgangskode.Text = txtKode.Text
     End Sub

@@ -114,10 +114,10 @@ Public Class JobTest
                                                 Assert.Matches("^[0-9]{12}$", Generer.txtKode.Text)
                                                 Generer.chkTal.Checked = False
                                                 Assert.Equal("", Generer.txtKode.Text)
-                                                Generer.cmdKopierBrugernavn.PerformClick()
+                                                Generer.cmdKopier.PerformClick()
                                                 Generer.chkSmå.Checked = True
                                                 Assert.Matches("^[a-km-z]{12}$", Generer.txtKode.Text)
-                                                Generer.cmdKopierBrugernavn.PerformClick()
+                                                Generer.cmdKopier.PerformClick()
                                                 Assert.Equal(Generer.txtKode.Text, Clipboard.GetText())
                                                 Assert.Equal(Generer.txtKode.Text, Forms.FrmNy.txtAdgangskode.Text)
                                             End Sub)
