@@ -26,7 +26,7 @@ Partial Class frmDetaljer
         Me.tpDetaljer = New System.Windows.Forms.TabPage()
         Me.txtNoter = New System.Windows.Forms.TextBox()
         Me.cmdKopierHjemmeside = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.cmdHjemmeside = New System.Windows.Forms.Button()
         Me.cmdKopierAdgangskode = New System.Windows.Forms.Button()
         Me.cmdKopierBrugernavn = New System.Windows.Forms.Button()
         Me.lblNoter = New System.Windows.Forms.Label()
@@ -47,7 +47,7 @@ Partial Class frmDetaljer
         '
         Me.tpDetaljer.Controls.Add(Me.txtNoter)
         Me.tpDetaljer.Controls.Add(Me.cmdKopierHjemmeside)
-        Me.tpDetaljer.Controls.Add(Me.Button3)
+        Me.tpDetaljer.Controls.Add(Me.cmdHjemmeside)
         Me.tpDetaljer.Controls.Add(Me.cmdKopierAdgangskode)
         Me.tpDetaljer.Controls.Add(Me.cmdKopierBrugernavn)
         Me.tpDetaljer.Controls.Add(Me.lblNoter)
@@ -92,15 +92,15 @@ Partial Class frmDetaljer
         Me.cmdKopierHjemmeside.TabIndex = 8
         Me.cmdKopierHjemmeside.UseVisualStyleBackColor = True
         '
-        'Button3
+        'cmdHjemmeside
         '
-        Me.Button3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
-        Me.Button3.Location = New System.Drawing.Point(302, 82)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(23, 23)
-        Me.Button3.TabIndex = 9
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.cmdHjemmeside.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdHjemmeside.Image = CType(resources.GetObject("cmdHjemmeside.Image"), System.Drawing.Image)
+        Me.cmdHjemmeside.Location = New System.Drawing.Point(302, 82)
+        Me.cmdHjemmeside.Name = "cmdHjemmeside"
+        Me.cmdHjemmeside.Size = New System.Drawing.Size(23, 23)
+        Me.cmdHjemmeside.TabIndex = 9
+        Me.cmdHjemmeside.UseVisualStyleBackColor = True
         '
         'cmdKopierAdgangskode
         '
@@ -262,7 +262,7 @@ Partial Class frmDetaljer
     Friend WithEvents cmdRediger As Button
     Friend WithEvents cmdKopierBrugernavn As Button
     Friend WithEvents cmdKopierAdgangskode As Button
-    Friend WithEvents Button3 As Button
+    Friend WithEvents cmdHjemmeside As Button
     Friend WithEvents cmdKopierHjemmeside As Button
     Friend WithEvents txtNoter As TextBox
 End Class

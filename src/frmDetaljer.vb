@@ -47,7 +47,7 @@ Public Class frmDetaljer
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub CmdHjemmeside_Click(sender As Object, e As EventArgs) Handles cmdHjemmeside.Click
         ' Any exception from opening the address is swallowed.
         Try
             Hjemmeside(txtHjemmeside.Text)
