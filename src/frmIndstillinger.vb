@@ -26,35 +26,35 @@ Public Class frmIndstillinger
     ''' save settings or change the toolbar. By the time Click fires, Checked already holds the new
     ''' state.
     ''' </summary>
-    Private Sub ChkNytDokument_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkNytDokument.Click
+    Private Sub ChkNytDokument_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkNytDokument.Click
         HandleCheckboxes(frmMain.cmdNytDokument, chkNytDokument, frmMain.cmdSepNytDokument)
     End Sub
 
-    Private Sub ChkDetaljer_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDetaljer.Click
+    Private Sub ChkDetaljer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDetaljer.Click
         HandleCheckboxes(frmMain.cmdVisDetaljer, chkDetaljer)
     End Sub
 
-    Private Sub ChkRediger_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRediger.Click
+    Private Sub ChkRediger_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRediger.Click
         HandleCheckboxes(frmMain.cmdRediger, chkRediger)
     End Sub
 
-    Private Sub ChkHjemmeside_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHjemmeside.Click
+    Private Sub ChkHjemmeside_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHjemmeside.Click
         HandleCheckboxes(frmMain.cmdHjemmeside, chkHjemmeside)
     End Sub
 
-    Private Sub ChkSlet_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSlet.Click
+    Private Sub ChkSlet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSlet.Click
         HandleCheckboxes(frmMain.cmdSlet, chkSlet)
     End Sub
 
-    Private Sub ChkKopier_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKopier.Click
+    Private Sub ChkKopier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKopier.Click
         HandleCheckboxes(frmMain.cmdKopier, chkKopier)
     End Sub
 
-    Private Sub ChkIndstillinger_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkIndstillinger.Click
+    Private Sub ChkIndstillinger_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkIndstillinger.Click
         HandleCheckboxes(frmMain.cmdIndstillinger, chkIndstillinger, frmMain.cmdSepIndstillinger)
     End Sub
 
-    Private Sub ChkOm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkOm.Click
+    Private Sub ChkOm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkOm.Click
         HandleCheckboxes(frmMain.cmdOm, chkOm, frmMain.cmdSepOm)
     End Sub
 

@@ -522,7 +522,7 @@ Public Class frmMain
         SaveSetting(AppExeName(False), "Indstillinger", "View", "Tile")
     End Sub
 
-    Private Sub CmuGitterlinjer_Click(sender As Object, e As EventArgs) Handles mnuGitterlinjer.Click
+    Private Sub MnuGitterlinjer_Click(sender As Object, e As EventArgs) Handles mnuGitterlinjer.Click
         If mnuGitterlinjer.Checked = False Then
             SaveSetting(AppExeName(False), "Indstillinger", "Gridlines", "True")
             mnuGitterlinjer.Checked = True
