@@ -27,14 +27,14 @@ Module modProgram
                         ' DokumenterAccess is not cleared, so imported records are added to the
                         ' open ones.
                         LV.Items.Clear()
-                        For Each XDocument In XDoc.Descendants("Dokument")
+                        For Each DokumentElement In XDoc.Descendants("Dokument")
                             DokumenterAccess.Add(New ZenratroData With {
-                                                 .Titel = XDocument.Element("Titel"),
-                                                 .Brugernavn = XDocument.Element("Brugernavn"),
-                                                 .Adgangskode = XDocument.Element("Adgangskode"),
-                                                 .Hjemmeside = XDocument.Element("Hjemmeside"),
-                                                 .Noter = XDocument.Element("Noter").Value.Replace(vbLf, vbCrLf),
-                                                 .Billede = XDocument.Element("Billede")
+                                                 .Titel = DokumentElement.Element("Titel"),
+                                                 .Brugernavn = DokumentElement.Element("Brugernavn"),
+                                                 .Adgangskode = DokumentElement.Element("Adgangskode"),
+                                                 .Hjemmeside = DokumentElement.Element("Hjemmeside"),
+                                                 .Noter = DokumentElement.Element("Noter").Value.Replace(vbLf, vbCrLf),
+                                                 .Billede = DokumentElement.Element("Billede")
                                                  })
 
                         Next
@@ -97,14 +97,14 @@ Module modProgram
                         LV.Items.Clear()
                         ' Opening replaces all records, unlike ImporterData.
                         DokumenterAccess.Clear()
-                        For Each XDocument In XDoc.Descendants("Dokument")
+                        For Each DokumentElement In XDoc.Descendants("Dokument")
                             DokumenterAccess.Add(New ZenratroData With {
-                                                 .Titel = XDocument.Element("Titel"),
-                                                 .Brugernavn = XDocument.Element("Brugernavn"),
-                                                 .Adgangskode = XDocument.Element("Adgangskode"),
-                                                 .Hjemmeside = XDocument.Element("Hjemmeside"),
-                                                 .Noter = XDocument.Element("Noter").Value.Replace(vbLf, vbCrLf),
-                                                 .Billede = XDocument.Element("Billede")
+                                                 .Titel = DokumentElement.Element("Titel"),
+                                                 .Brugernavn = DokumentElement.Element("Brugernavn"),
+                                                 .Adgangskode = DokumentElement.Element("Adgangskode"),
+                                                 .Hjemmeside = DokumentElement.Element("Hjemmeside"),
+                                                 .Noter = DokumentElement.Element("Noter").Value.Replace(vbLf, vbCrLf),
+                                                 .Billede = DokumentElement.Element("Billede")
                                                  })
                         Next
                         DokumenterAccess.Sort(Function(Dokument As ZenratroData) Dokument.Titel)
